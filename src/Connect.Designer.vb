@@ -10,6 +10,7 @@ Partial Class Connect
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            tunnelTime.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
