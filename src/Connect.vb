@@ -5,7 +5,7 @@ Public Class Connect
     Private countit As Integer = 0
 
     Private Sub Connect_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ProgressBar1.Value() = 0
+        ProgressBar1.Value = 0
         countit = 0
     End Sub
 
@@ -18,7 +18,7 @@ Public Class Connect
         ' Clamp at the bar's default Maximum of 100, since a larger Value throws.
         If countit > 100 Then countit = 100
 
-        ProgressBar1.Value() = countit
+        ProgressBar1.Value = countit
 
         If countit = 100 Then
             Me.Close()
